@@ -12,7 +12,7 @@ Public Class Form1
     Public minDate As String = firstDate
     Public maxDate As String = filDato
     Dim ex As Exception
-    Public path As String = System.Environment.GetFolderPath(Environment.SpecialFolder.MyPictures) + "\"
+    Public path As String = System.Environment.GetFolderPath(Environment.SpecialFolder.MyPictures) + IO.Path.DirectorySeparatorChar
     Dim i, ii As Integer
 
     Private Sub btnGet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGet.Click
@@ -34,8 +34,8 @@ Public Class Form1
 
         folderDialog.ShowDialog()
         path = folderDialog.SelectedPath
-        ' path must end in a backslash because fileName appends to it directly.
-        path = path & "\"
+        ' path must end in a directory separator because fileName appends to it directly.
+        path = path & IO.Path.DirectorySeparatorChar
 
     End Sub
 
@@ -53,7 +53,7 @@ Public Class Form1
         If path = "" Then
             folderDialog.ShowDialog()
             path = folderDialog.SelectedPath
-            path = path & "\"
+            path = path & IO.Path.DirectorySeparatorChar
         End If
         ' Walks back from today and stops before firstDate. Yesterday yields only today, and seven
         ' days back yields seven strips.
@@ -74,7 +74,7 @@ Public Class Form1
 
             ii = ii - 1
             filDato = Format(Today.AddDays(ii), "yyyy-MM-dd")
-            txtMain.Text = txtMain.Text & vbNewLine & fileName
+            txtMain.AppendText(vbNewLine & fileName)
         Loop
         ' Reset so the next call starts at today again.
         filDato = Format(Today(), "yyyy-MM-dd")
