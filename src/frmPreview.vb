@@ -6,7 +6,7 @@ Public Class frmPreview
     Private Sub frmPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Today's sinfest - " & Form1.fileName
         Try
-            pbxM.Image = Image.FromFile(Form1.fileName)
+            pbxM.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Form1.fileName)))
             Dim imgHeight As Integer = pbxM.Image.Height
             Dim imgWidth As Integer = pbxM.Image.Width
 
