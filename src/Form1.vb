@@ -32,7 +32,7 @@ Public Class Form1
     
     Private Sub btnPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPath.Click
 
-        folderDialog.ShowDialog()
+        If folderDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         path = folderDialog.SelectedPath
         ' path must end in a directory separator because fileName appends to it directly.
         path = path & IO.Path.DirectorySeparatorChar
@@ -51,7 +51,7 @@ Public Class Form1
     Private Sub getM()
 
         If path = "" Then
-            folderDialog.ShowDialog()
+            If folderDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
             path = folderDialog.SelectedPath
             path = path & IO.Path.DirectorySeparatorChar
         End If

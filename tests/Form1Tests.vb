@@ -41,6 +41,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub SaveToKeepsTheFolderWhenItsDialogIsCancelled()
+        Dim before As String = main.path
+        Using cancel As New Timer With {.Interval = 500, .Enabled = True}
+            ' Closes the folder dialog's window, as its Cancel button does.
+            AddHandler cancel.Tick, Sub() Application.OpenForms.Cast(Of Form)().Last().Close()
+            main.btnPath.PerformClick()
+        End Using
+        Assert.Equal(before, main.path)
+    End Sub
+
+    <Fact>
     Public Sub GetTodaySavesTheStripAndPreviewsIt()
         site.Serve(Today)
         main.btnGetToday.PerformClick()
