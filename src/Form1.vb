@@ -17,8 +17,9 @@ Public Class Form1
 
     Private Sub btnGet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGet.Click
 
-        ' Other buttons overwrite firstDate, so restore the archive start.
-        firstDate = "2000-01-17"
+        ' Other buttons overwrite firstDate, so restore the day before the archive start, as getM
+        ' stops before firstDate.
+        firstDate = "2000-01-16"
         getM()
 
     End Sub

@@ -85,11 +85,11 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub GetAllReachesTheArchiveStart()
-        site.Serve(#1/18/2000#)
+        site.Serve(#1/17/2000#)
         main.btnGet.PerformClick()
         Dim names() As String = Listed()
-        Assert.Equal((Today - #1/18/2000#).Days + 1, names.Length)
-        Assert.Equal(Name(#1/18/2000#), names.Last())
-        Assert.True(IO.File.Exists(Name(#1/18/2000#)))
+        Assert.Equal((Today - #1/17/2000#).Days + 1, names.Length)
+        Assert.Equal(Name(#1/17/2000#), names.Last())
+        Assert.True(IO.File.Exists(Name(#1/17/2000#)))
     End Sub
 End Class
