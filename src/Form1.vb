@@ -11,9 +11,8 @@ Public Class Form1
     Public fileName As String
     Public minDate As String = firstDate
     Public maxDate As String = filDato
-    Dim ex As Exception
     Public path As String = System.Environment.GetFolderPath(Environment.SpecialFolder.MyPictures) + IO.Path.DirectorySeparatorChar
-    Dim i, ii As Integer
+    Dim ii As Integer
 
     Private Sub btnGet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGet.Click
 

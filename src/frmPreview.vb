@@ -1,6 +1,5 @@
 Public Class frmPreview
 
-    Dim ex2 As Exception
     Dim screenHeight As Integer = Screen.PrimaryScreen.Bounds.Height
 
     Private Sub frmPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -20,7 +19,7 @@ Public Class frmPreview
             ' taller.
             Me.Height = screenHeight - 150
             Me.Width = Me.Width + 10
-        Catch ex2 As Exception
+        Catch ex As Exception
             ' Reached when the file is missing or not an image, including a failed download's
             ' marked name.
             MsgBox("No sinfest today", MsgBoxStyle.Critical)
