@@ -12,7 +12,7 @@ Public Class Form1
     Public minDate As String = firstDate
     Public maxDate As String = filDato
     Public path As String = System.Environment.GetFolderPath(Environment.SpecialFolder.MyPictures) + IO.Path.DirectorySeparatorChar
-    Dim ii As Integer
+    Dim dayOffset As Integer
 
     Private Sub btnGet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGet.Click
 
@@ -72,14 +72,14 @@ Public Class Form1
                 fileName = fileName & "    404"
             End Try
 
-            ii = ii - 1
-            filDato = Format(Today.AddDays(ii), "yyyy-MM-dd")
+            dayOffset = dayOffset - 1
+            filDato = Format(Today.AddDays(dayOffset), "yyyy-MM-dd")
             txtMain.AppendText(vbNewLine & fileName)
         Loop
         ' Reset so the next call starts at today again.
         filDato = Format(Today(), "yyyy-MM-dd")
 
-        ii = 0
+        dayOffset = 0
     End Sub
 
     Private Sub btnGetToday_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetToday.Click
